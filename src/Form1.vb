@@ -16,9 +16,8 @@ Public Class Form1
         Start("http://theme-artist.example/")
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Runs on Button1.Click despite its name. Only Yes launches the tool; No leaves the button
-        ' enabled.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Only Yes launches the tool; No leaves the button enabled.
         Select Case MsgBox("Did you read the instructions of disabling it? If not, read that first! That is important. Continue?", vbYesNo)
             Case MsgBoxResult.Yes
                 ' Any launch failure, such as a missing file, is swallowed, and the button below
